@@ -49,6 +49,11 @@ Public Class QuizWindowTests
         GetType(Form1).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {form, EventArgs.Empty})
     End Sub
 
+    ' TextBox2 is the wrong box, or TextBox3 where the mistake is in TextBox2.
+    Private Sub ClickWrongBox(np As Integer)
+        Invoke("TextBox" & If(MistakeBox(np) = 2, 3, 2) & "_MouseClick")
+    End Sub
+
     Private Function Box(n As Integer) As TextBox
         Return CType(form.Controls("TextBox" & n), TextBox)
     End Function
@@ -76,13 +81,13 @@ Public Class QuizWindowTests
     Public Sub EnterAndNextProgramShowAProgramWithAFreshHint()
         Dim np = Enter()
         AssertProgramShown(np)
-        Invoke("TextBox" & If(MistakeBox(np) = 2, 3, 2) & "_MouseClick")
+        ClickWrongBox(np)
         form.Button2.PerformClick()
         Assert.Equal("Next Program", form.Button1.Text)
         form.Button1.PerformClick()
         np = Me.Np()
         AssertProgramShown(np)
-        Invoke("TextBox" & If(MistakeBox(np) = 2, 3, 2) & "_MouseClick")
+        ClickWrongBox(np)
         Assert.Equal(2, closed)
         Assert.True(form.TextBox1.Visible)
         form.Button2.PerformClick()
@@ -128,12 +133,11 @@ Public Class QuizWindowTests
     <Fact>
     Public Sub BoxClicksOpenTheMistakeOrHintThenEndTheProgram()
         Dim np = Enter()
-        Dim wrong = "TextBox" & If(MistakeBox(np) = 2, 3, 2) & "_MouseClick"
-        Invoke(wrong)
+        ClickWrongBox(np)
         Assert.Equal(1, closed)
         Assert.True(form.TextBox1.Visible)
         Assert.False(form.TextBox8.Visible)
-        Invoke(wrong)
+        ClickWrongBox(np)
         Assert.Equal(2, closed)
         Assert.Equal("1 out of 5 attempts over.", form.TextBox8.Text)
         Assert.False(form.TextBox1.Visible)
