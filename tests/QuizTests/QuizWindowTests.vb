@@ -117,7 +117,6 @@ Public Class QuizWindowTests
     Public Sub FiveWrongAnswersShowTheFinalScore()
         Enter()
         For attempt = 1 To 5
-            Box(1).Text = "result = 564;"
             form.Button2.PerformClick()
             If attempt < 5 Then
                 Assert.Equal("INCORRECT. " & attempt & " out of 5 attempts over. ", form.TextBox8.Text)
