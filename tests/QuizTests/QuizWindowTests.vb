@@ -139,6 +139,7 @@ Public Class QuizWindowTests
         ClickWrongBox(np)
         Assert.Equal(2, closed)
         Assert.Equal("1 out of 5 attempts over.", form.TextBox8.Text)
+        Assert.False(form.Timer1.Enabled)
         Assert.False(form.TextBox1.Visible)
         Assert.Equal("Next Program", form.Button1.Text)
         Assert.Equal("Quit Now", form.Button2.Text)

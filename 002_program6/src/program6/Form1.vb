@@ -500,6 +500,8 @@ Public Class Form1
                         nt += 1
                     Case Else
                         'kill program - 3rd strike
+                        'stop the countdown
+                        Timer1.Enabled = False
                         'increment number of attempts
                         attempts += 1
                         MsgBox("That was your last chance. Only 2 attempts allowed.", MsgBoxStyle.OkOnly, "Hint")
@@ -507,7 +509,7 @@ Public Class Form1
                         'displays that there are still additional attempts to go...
                         TextBox8.Visible = True
                         ' The program ends here without being graded, so numCorrect stays the
-                        ' same. The countdown label and timer are not touched here.
+                        ' same. The countdown label keeps the time left.
                         TextBox8.Text = attempts & " out of " & attemptsMax & " attempts over. "
 
                         'change the 'Confirm' button to 'Next Program'
@@ -543,6 +545,8 @@ Public Class Form1
                         nt += 1
                     Case Else
                         'kill program - 3rd strike
+                        'stop the countdown
+                        Timer1.Enabled = False
                         attempts += 1
                         MsgBox("That was your last chance. Only 2 attempts allowed..", MsgBoxStyle.OkOnly, "Hint")
 
@@ -582,6 +586,8 @@ Public Class Form1
                         nt += 1
                     Case Else
                         'kill program - 3rd strike
+                        'stop the countdown
+                        Timer1.Enabled = False
                         attempts += 1
                         MsgBox("That was your last chance. Only 2 attempts allowed.", MsgBoxStyle.OkOnly, "Hint")
 
@@ -621,6 +627,8 @@ Public Class Form1
                         nt += 1
                     Case Else
                         'kill program - 3rd strike
+                        'stop the countdown
+                        Timer1.Enabled = False
                         attempts += 1
                         MsgBox("That was your last chance. Only 2 attempts allowed.", MsgBoxStyle.OkOnly, "Hint")
 
@@ -660,6 +668,8 @@ Public Class Form1
                         nt += 1
                     Case Else
                         'kill program - 3rd strike
+                        'stop the countdown
+                        Timer1.Enabled = False
                         attempts += 1
                         MsgBox("That was your last chance. Only 2 attempts allowed.", MsgBoxStyle.OkOnly, "Hint")
 
@@ -699,6 +709,8 @@ Public Class Form1
                         nt += 1
                     Case Else
                         'kill program - 3rd strike
+                        'stop the countdown
+                        Timer1.Enabled = False
                         attempts += 1
                         MsgBox("That was your last chance. Only 2 attempts allowed.", MsgBoxStyle.OkOnly, "Hint")
 
