@@ -124,9 +124,6 @@ Public Class Form1
             If attempts < 5 Then
                 Button1.Visible = True
                 Button1.Text = "Next Program"
-            Else
-                'final score to be shown after the allowed number of attempts is over
-                display_fnl_score()
             End If
 
             'change the button to 'Quit Now'
@@ -257,6 +254,11 @@ Public Class Form1
                     End If
             End Select
 
+            'final score to be shown after the allowed number of attempts is over, once this
+            'last answer is graded
+            If attempts >= 5 Then
+                display_fnl_score()
+            End If
         End If
     End Sub
 
