@@ -24,8 +24,8 @@ Public Class Form1
     Dim newLocY As Integer = 100
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The limit of 5 stated in this text is separate from attemptsMax and the literal 5
-        ' checks, so all must be changed together.
+        ' The limit of 5 stated in this text is separate from attemptsMax, so both must be
+        ' changed together.
         txtInstr.Text = "This tool will randomly display a test program. Each program contains ONE and only ONE mistake. You are required to identify the mistake and correct it." & vbCrLf & vbCrLf &
                          "Click on a textbox to enable it and apply a change in it. If you click the incorrect textbox, you will be allowed one more attempt to identify the correct textbox and apply the change in it." & vbCrLf & vbCrLf &
                          "Once you are sure you have entered the correct answer, click the ‘Confirm’ button. If the answer is incorrect, you will be given another test program to try. However, you will only be allowed a maximum of 5 separate attempts. If the answer is right, your score will be printed out and the program will quit."
@@ -121,7 +121,7 @@ Public Class Form1
             TextBox8.Visible = True
 
             'change the 'Confirm' button to 'Next Program'
-            If attempts < 5 Then
+            If attempts < attemptsMax Then
                 Button1.Visible = True
                 Button1.Text = "Next Program"
             End If
@@ -256,7 +256,7 @@ Public Class Form1
 
             'final score to be shown after the allowed number of attempts is over, once this
             'last answer is graded
-            If attempts >= 5 Then
+            If attempts >= attemptsMax Then
                 display_fnl_score()
             End If
         End If
@@ -286,7 +286,7 @@ Public Class Form1
             ' A timeout counts as a used attempt like a wrong answer, and numCorrect is left
             ' unchanged.
             attempts += 1
-            If attempts < 5 Then
+            If attempts < attemptsMax Then
                 Button1.Visible = True
                 Button1.Text = "Next Program"
                 TextBox8.Visible = True
@@ -515,7 +515,7 @@ Public Class Form1
                         TextBox8.Text = attempts & " out of " & attemptsMax & " attempts over. "
 
                         'change the 'Confirm' button to 'Next Program'
-                        If attempts < 5 Then
+                        If attempts < attemptsMax Then
                             Button1.Visible = True
                             Button1.Text = "Next Program"
                         Else
@@ -557,7 +557,7 @@ Public Class Form1
                         TextBox8.Text = attempts & " out of " & attemptsMax & " attempts over."
 
                         'change the 'Confirm' button to 'Next Program'
-                        If attempts < 5 Then
+                        If attempts < attemptsMax Then
                             Button1.Visible = True
                             Button1.Text = "Next Program"
                         Else
@@ -598,7 +598,7 @@ Public Class Form1
                         TextBox8.Text = attempts & " out of " & attemptsMax & " attempts over."
 
                         'change the 'Confirm' button to 'Next Program'
-                        If attempts < 5 Then
+                        If attempts < attemptsMax Then
                             Button1.Visible = True
                             Button1.Text = "Next Program"
                         Else
@@ -639,7 +639,7 @@ Public Class Form1
                         TextBox8.Text = attempts & " out of " & attemptsMax & " attempts over."
 
                         'change the 'Confirm' button to 'Next Program'
-                        If attempts < 5 Then
+                        If attempts < attemptsMax Then
                             Button1.Visible = True
                             Button1.Text = "Next Program"
                         Else
@@ -680,7 +680,7 @@ Public Class Form1
                         TextBox8.Text = attempts & " out of " & attemptsMax & " attempts over."
 
                         'change the 'Confirm' button to 'Next Program'
-                        If attempts < 5 Then
+                        If attempts < attemptsMax Then
                             Button1.Visible = True
                             Button1.Text = "Next Program"
                         Else
@@ -721,7 +721,7 @@ Public Class Form1
                         TextBox8.Text = attempts & " out of " & attemptsMax & " attempts over."
 
                         'change the 'Confirm' button to 'Next Program'
-                        If attempts < 5 Then
+                        If attempts < attemptsMax Then
                             Button1.Visible = True
                             Button1.Text = "Next Program"
                         Else
