@@ -273,7 +273,7 @@ Public Class Form1
 
         ' Adding 59 and taking Mod 60 steps back one second with wrap-around: 37 becomes 36 and 00
         ' becomes 59. Only a wrap to 59 borrows a minute.
-        c_sek = (c_sek + (60 - 1)) Mod 60
+        c_sek = (c_sek + 59) Mod 60
 
         If c_sek = 59 Then
             c_min = c_min - 1
