@@ -92,7 +92,6 @@ Public Class Form1
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim txt1 As String = ""
-        Dim txt2 As String = ""
 
         'stop the countdown
         Timer1.Enabled = False
