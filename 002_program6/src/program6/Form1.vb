@@ -348,7 +348,7 @@ Public Class Form1
         ' at least 1.
         ListBox1.Items.Add(String.Format(strFmt, "FINAL SCORE: ", CInt(numCorrect / attempts * 100) & "/100"))
         'final score security validator - last digit of 2 x student number, displayed as a string
-        ListBox1.Items.Add(String.Format(strFmt, "SECURITY CODE: ", "" & CStr(2 * Val(sn) Mod 10 Mod 10)))
+        ListBox1.Items.Add(String.Format(strFmt, "SECURITY CODE: ", CStr(2 * Val(sn) Mod 10)))
     End Sub
 
     ''' <summary>
